@@ -80,7 +80,7 @@ Public Class CombatCalculatorForm
             Vulnerable = False
             DefenseModString = " && has resistance"
         End If
-        DefenseSummaryLabel.Text = "AC " & AC & DefenseModString
+        DefenseSummaryLabel.Text = "AC " & ACTextBox.Text & DefenseModString
     End Sub
     Private Sub VulnerableRadioButton_MouseClick(sender As Object, e As MouseEventArgs) Handles VulnerableRadioButton.MouseClick
         If Vulnerable = True Then
@@ -94,7 +94,7 @@ Public Class CombatCalculatorForm
             Vulnerable = True
             DefenseModString = " && is vulnerable"
         End If
-        DefenseSummaryLabel.Text = "AC " & AC & DefenseModString
+        DefenseSummaryLabel.Text = "AC " & ACTextBox.Text & DefenseModString
     End Sub
     Private Sub AttackModTextBox_LostFocus(sender As Object, e As EventArgs) Handles AttackModTextBox.LostFocus
         Dim myOut As Integer
