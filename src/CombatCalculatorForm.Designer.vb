@@ -175,7 +175,7 @@ Partial Class CombatCalculatorForm
         Me.ChanceToHitGroupBox.BackColor = System.Drawing.Color.Transparent
         Me.ChanceToHitGroupBox.Controls.Add(Me.VulnerableRadioButton)
         Me.ChanceToHitGroupBox.Controls.Add(Me.ResistantRadioButton)
-        Me.ChanceToHitGroupBox.Controls.Add(Me.AttackerLabel)
+        Me.ChanceToHitGroupBox.Controls.Add(Me.DefenderLabel)
         Me.ChanceToHitGroupBox.Controls.Add(Me.ACTextBox)
         Me.ChanceToHitGroupBox.Controls.Add(Me.ACLabel)
         Me.ChanceToHitGroupBox.Font = New System.Drawing.Font("Book Antiqua", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -335,7 +335,7 @@ Partial Class CombatCalculatorForm
         Me.DmgGroupBox.Controls.Add(Me.Label1)
         Me.DmgGroupBox.Controls.Add(Me.AdvantageRadioButton)
         Me.DmgGroupBox.Controls.Add(Me.DisadvantageRadioButton)
-        Me.DmgGroupBox.Controls.Add(Me.DefenderLabel)
+        Me.DmgGroupBox.Controls.Add(Me.AttackerLabel)
         Me.DmgGroupBox.Controls.Add(Me.DmgModTextBox)
         Me.DmgGroupBox.Controls.Add(Me.DmgDieNumTextBox)
         Me.DmgGroupBox.Controls.Add(Me.MinCritRollTextBox)

@@ -251,8 +251,8 @@ Public Class CombatCalculatorForm
     End Sub
     Private Sub CritBonusTextBox_LostFocus(sender As Object, e As EventArgs) Handles CritBonusTextBox.LostFocus
         ' Character 0 is the mask's literal x, and the digit after it is the dice multiplier on a
-        ' crit. Values 0 and 1 are raised to 2.
-        If (ToInt32(CritBonusTextBox.Text.Substring(1, 1)) < 2) Then
+        ' crit. Values 0 and 1, or no digit at all, are raised to 2.
+        If (Val(Mid(CritBonusTextBox.Text, 2, 1)) < 2) Then
             CritBonusTextBox.Text = "2"
         End If
     End Sub
@@ -298,10 +298,10 @@ Public Class CombatCalculatorForm
         If (HitChance < 0) Then
             HitChance = 0
         End If
-        ' The crit faces, 21 - MinCritChance, are added on top of the normal hit faces. That is 1
-        ' face for 20 and 3 faces for 18.
-        If (AC > MinCritChance) Then
-            HitChance += 21 - MinCritChance
+        ' Every crit roll hits, so there are at least 21 - MinCritChance hit faces. That is 1 face
+        ' for 20 and 3 faces for 18.
+        If (HitChance < 21 - MinCritChance) Then
+            HitChance = 21 - MinCritChance
         End If
         'Multiply by 5% 
         HitChance *= 5

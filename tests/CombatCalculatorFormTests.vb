@@ -48,6 +48,8 @@ Public Class CombatCalculatorFormTests
     Public Sub Start_ShowsTheSummariesOfTheDefaults()
         Assert.Equal("+0 To Hit, 1d4+0 (x1)", Form.AttackSummaryLabel.Text)
         Assert.Equal("AC 10", Form.DefenseSummaryLabel.Text)
+        Assert.Same(Form.AttackModTextBox.Parent, Form.AttackerLabel.Parent)
+        Assert.Same(Form.ACTextBox.Parent, Form.DefenderLabel.Parent)
     End Sub
 
     <Fact>
@@ -119,6 +121,8 @@ Public Class CombatCalculatorFormTests
 
         Enter(Form.CritBonusTextBox, "1")
         Assert.Equal("x2", Form.CritBonusTextBox.Text)
+        Enter(Form.CritBonusTextBox, "")
+        Assert.Equal("x2", Form.CritBonusTextBox.Text)
     End Sub
 
     <Fact>
@@ -168,15 +172,23 @@ Public Class CombatCalculatorFormTests
     End Sub
 
     <Fact>
-    Public Sub ChanceToHit_IsCappedAt95AndCritFacesHitAboveTheMinimumCritRoll()
+    Public Sub ChanceToHit_IsCappedAt95AndEveryCritRollHitsOnce()
         Enter(Form.AttackModTextBox, "20")
         Calculate()
         Assert.Equal("- 95% -", Form.ChanceToHitResultLabel.Text)
 
+        ' Rolls 18 to 20 hit, and 19 and 20 are not counted a second time.
         Enter(Form.AttackModTextBox, "0")
-        Enter(Form.ACTextBox, "30")
+        Enter(Form.ACTextBox, "19")
         Enter(Form.MinCritRollTextBox, "18")
         Calculate()
         Assert.Equal("- 15% -", Form.ChanceToHitResultLabel.Text)
+
+        ' A natural 20 hits even when AC is at the minimum crit roll and out of reach.
+        Enter(Form.AttackModTextBox, "-5")
+        Enter(Form.ACTextBox, "20")
+        Enter(Form.MinCritRollTextBox, "20")
+        Calculate()
+        Assert.Equal("- 5% -", Form.ChanceToHitResultLabel.Text)
     End Sub
 End Class
