@@ -31,7 +31,7 @@ Partial Class CombatCalculatorForm
         Me.AttackNumLabel = New System.Windows.Forms.Label()
         Me.MinDmgLabel = New System.Windows.Forms.Label()
         Me.MaxCritDmgLabel = New System.Windows.Forms.Label()
-        Me.CritChanceLabel = New System.Windows.Forms.Label()
+        Me.MinCritRollLabel = New System.Windows.Forms.Label()
         Me.MaxNormalDmgLabel = New System.Windows.Forms.Label()
         Me.ChanceToHitGroupBox = New System.Windows.Forms.GroupBox()
         Me.VulnerableRadioButton = New System.Windows.Forms.RadioButton()
@@ -47,7 +47,7 @@ Partial Class CombatCalculatorForm
         Me.AttackModTextBox = New System.Windows.Forms.TextBox()
         Me.DmgGroupBox = New System.Windows.Forms.GroupBox()
         Me.CritBonusTextBox = New System.Windows.Forms.MaskedTextBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.CritBonusLabel = New System.Windows.Forms.Label()
         Me.AdvantageRadioButton = New System.Windows.Forms.RadioButton()
         Me.DisadvantageRadioButton = New System.Windows.Forms.RadioButton()
         Me.DefenderLabel = New System.Windows.Forms.Label()
@@ -150,15 +150,15 @@ Partial Class CombatCalculatorForm
         Me.MaxCritDmgLabel.Text = "Maximum Crit Damage:"
         Me.MaxCritDmgLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CritChanceLabel
+        'MinCritRollLabel
         '
-        Me.CritChanceLabel.AutoSize = True
-        Me.CritChanceLabel.Location = New System.Drawing.Point(10, 86)
-        Me.CritChanceLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.CritChanceLabel.Name = "CritChanceLabel"
-        Me.CritChanceLabel.Size = New System.Drawing.Size(119, 17)
-        Me.CritChanceLabel.TabIndex = 2
-        Me.CritChanceLabel.Text = "Minimum Crit Roll:"
+        Me.MinCritRollLabel.AutoSize = True
+        Me.MinCritRollLabel.Location = New System.Drawing.Point(10, 86)
+        Me.MinCritRollLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.MinCritRollLabel.Name = "MinCritRollLabel"
+        Me.MinCritRollLabel.Size = New System.Drawing.Size(119, 17)
+        Me.MinCritRollLabel.TabIndex = 2
+        Me.MinCritRollLabel.Text = "Minimum Crit Roll:"
         '
         'MaxNormalDmgLabel
         '
@@ -332,14 +332,14 @@ Partial Class CombatCalculatorForm
         '
         Me.DmgGroupBox.BackColor = System.Drawing.Color.Transparent
         Me.DmgGroupBox.Controls.Add(Me.CritBonusTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.Label1)
+        Me.DmgGroupBox.Controls.Add(Me.CritBonusLabel)
         Me.DmgGroupBox.Controls.Add(Me.AdvantageRadioButton)
         Me.DmgGroupBox.Controls.Add(Me.DisadvantageRadioButton)
         Me.DmgGroupBox.Controls.Add(Me.AttackerLabel)
         Me.DmgGroupBox.Controls.Add(Me.DmgModTextBox)
         Me.DmgGroupBox.Controls.Add(Me.DmgDieNumTextBox)
         Me.DmgGroupBox.Controls.Add(Me.MinCritRollTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.CritChanceLabel)
+        Me.DmgGroupBox.Controls.Add(Me.MinCritRollLabel)
         Me.DmgGroupBox.Controls.Add(Me.AttackNumTextBox)
         Me.DmgGroupBox.Controls.Add(Me.DmgDieComboBox)
         Me.DmgGroupBox.Controls.Add(Me.DmgModLabel)
@@ -370,15 +370,15 @@ Partial Class CombatCalculatorForm
         Me.CritBonusTextBox.Text = "2"
         Me.CritBonusTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Label1
+        'CritBonusLabel
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(182, 140)
-        Me.Label1.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(119, 17)
-        Me.Label1.TabIndex = 12
-        Me.Label1.Text = "Crit Damage Bonus:"
+        Me.CritBonusLabel.AutoSize = True
+        Me.CritBonusLabel.Location = New System.Drawing.Point(182, 140)
+        Me.CritBonusLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.CritBonusLabel.Name = "CritBonusLabel"
+        Me.CritBonusLabel.Size = New System.Drawing.Size(119, 17)
+        Me.CritBonusLabel.TabIndex = 12
+        Me.CritBonusLabel.Text = "Crit Damage Bonus:"
         '
         'AdvantageRadioButton
         '
@@ -612,7 +612,7 @@ Partial Class CombatCalculatorForm
     Friend WithEvents AttackNumLabel As Label
     Friend WithEvents MinDmgLabel As Label
     Friend WithEvents MaxCritDmgLabel As Label
-    Friend WithEvents CritChanceLabel As Label
+    Friend WithEvents MinCritRollLabel As Label
     Friend WithEvents MaxNormalDmgLabel As Label
     Friend WithEvents ChanceToHitGroupBox As GroupBox
     Friend WithEvents DmgGroupBox As GroupBox
@@ -639,7 +639,7 @@ Partial Class CombatCalculatorForm
     Friend WithEvents ResistantRadioButton As RadioButton
     Friend WithEvents AdvantageRadioButton As RadioButton
     Friend WithEvents DisadvantageRadioButton As RadioButton
-    Friend WithEvents Label1 As Label
+    Friend WithEvents CritBonusLabel As Label
     Friend WithEvents CritBonusTextBox As MaskedTextBox
     Friend WithEvents VsLabel As Label
     Friend WithEvents DefenseSummaryLabel As Label

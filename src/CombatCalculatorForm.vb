@@ -9,7 +9,7 @@ Public Class CombatCalculatorForm
     Dim AttackMod As Integer = 0
     Dim Advantage As Boolean = False
     Dim Disadvantage As Boolean = False
-    Dim MinCritChance As Integer = 20
+    Dim MinCritRoll As Integer = 20
     Dim HitChance As Double = 0
 
     Dim DmgDie As Integer = 4
@@ -275,7 +275,7 @@ Public Class CombatCalculatorForm
 
         AttackMod = ToInt32(AttackModTextBox.Text)
         NumAtks = ToInt32(AttackNumTextBox.Text)
-        MinCritChance = CInt(MinCritRollTextBox.Text)
+        MinCritRoll = CInt(MinCritRollTextBox.Text)
         ' These indexes follow the order of the combo box items, d4 through d12. Reordering that
         ' list means changing this mapping too.
         Select Case DmgDieComboBox.SelectedIndex
@@ -298,10 +298,10 @@ Public Class CombatCalculatorForm
         If (HitChance < 0) Then
             HitChance = 0
         End If
-        ' Every crit roll hits, so there are at least 21 - MinCritChance hit faces. That is 1 face
+        ' Every crit roll hits, so there are at least 21 - MinCritRoll hit faces. That is 1 face
         ' for 20 and 3 faces for 18.
-        If (HitChance < 21 - MinCritChance) Then
-            HitChance = 21 - MinCritChance
+        If (HitChance < 21 - MinCritRoll) Then
+            HitChance = 21 - MinCritRoll
         End If
         'Multiply by 5% 
         HitChance *= 5
