@@ -68,7 +68,7 @@ Public Class CombatCalculatorForm
         End If
         AttackSummaryLabel.Text = AttackModSign & AttackModTextBox.Text & ToHitString & DmgDieNumTextBox.Text & DmgDieComboBox.SelectedItem & DmgModSign & DmgModTextBox.Text & " (x" & AttackNumTextBox.Text & ")"
     End Sub
-    Private Sub ResistanceRadioButton_MouseClick(sender As Object, e As MouseEventArgs) Handles ResistantRadioButton.MouseClick
+    Private Sub ResistantRadioButton_MouseClick(sender As Object, e As MouseEventArgs) Handles ResistantRadioButton.MouseClick
         If Resistant = True Then
             ResistantRadioButton.Checked = False
             Resistant = False
@@ -256,7 +256,7 @@ Public Class CombatCalculatorForm
             CritBonusTextBox.Text = "2"
         End If
     End Sub
-    Private Sub CalcHitButton_Click(sender As Object, e As EventArgs) Handles CalcButton.Click
+    Private Sub CalcButton_Click(sender As Object, e As EventArgs) Handles CalcButton.Click
 
         Dim CritMod As Integer
 
