@@ -33,7 +33,7 @@ Partial Class CombatCalculatorForm
         Me.MaxCritDmgLabel = New System.Windows.Forms.Label()
         Me.MinCritRollLabel = New System.Windows.Forms.Label()
         Me.MaxNormalDmgLabel = New System.Windows.Forms.Label()
-        Me.ChanceToHitGroupBox = New System.Windows.Forms.GroupBox()
+        Me.DefenderGroupBox = New System.Windows.Forms.GroupBox()
         Me.VulnerableRadioButton = New System.Windows.Forms.RadioButton()
         Me.ResistantRadioButton = New System.Windows.Forms.RadioButton()
         Me.AttackerLabel = New System.Windows.Forms.Label()
@@ -45,7 +45,7 @@ Partial Class CombatCalculatorForm
         Me.MinCritRollTextBox = New System.Windows.Forms.TextBox()
         Me.ChanceToHitResultLabel = New System.Windows.Forms.Label()
         Me.AttackModTextBox = New System.Windows.Forms.TextBox()
-        Me.DmgGroupBox = New System.Windows.Forms.GroupBox()
+        Me.AttackerGroupBox = New System.Windows.Forms.GroupBox()
         Me.CritBonusTextBox = New System.Windows.Forms.MaskedTextBox()
         Me.CritBonusLabel = New System.Windows.Forms.Label()
         Me.AdvantageRadioButton = New System.Windows.Forms.RadioButton()
@@ -63,8 +63,8 @@ Partial Class CombatCalculatorForm
         Me.VsLabel = New System.Windows.Forms.Label()
         Me.DefenseSummaryLabel = New System.Windows.Forms.Label()
         Me.AttackSummaryLabel = New System.Windows.Forms.Label()
-        Me.ChanceToHitGroupBox.SuspendLayout()
-        Me.DmgGroupBox.SuspendLayout()
+        Me.DefenderGroupBox.SuspendLayout()
+        Me.AttackerGroupBox.SuspendLayout()
         Me.DmgCalcGroupBox.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -170,22 +170,22 @@ Partial Class CombatCalculatorForm
         Me.MaxNormalDmgLabel.Text = "Maximum Base Damage:"
         Me.MaxNormalDmgLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'ChanceToHitGroupBox
+        'DefenderGroupBox
         '
-        Me.ChanceToHitGroupBox.BackColor = System.Drawing.Color.Transparent
-        Me.ChanceToHitGroupBox.Controls.Add(Me.VulnerableRadioButton)
-        Me.ChanceToHitGroupBox.Controls.Add(Me.ResistantRadioButton)
-        Me.ChanceToHitGroupBox.Controls.Add(Me.DefenderLabel)
-        Me.ChanceToHitGroupBox.Controls.Add(Me.ACTextBox)
-        Me.ChanceToHitGroupBox.Controls.Add(Me.ACLabel)
-        Me.ChanceToHitGroupBox.Font = New System.Drawing.Font("Book Antiqua", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ChanceToHitGroupBox.Location = New System.Drawing.Point(16, 227)
-        Me.ChanceToHitGroupBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.ChanceToHitGroupBox.Name = "ChanceToHitGroupBox"
-        Me.ChanceToHitGroupBox.Padding = New System.Windows.Forms.Padding(2)
-        Me.ChanceToHitGroupBox.Size = New System.Drawing.Size(355, 115)
-        Me.ChanceToHitGroupBox.TabIndex = 3
-        Me.ChanceToHitGroupBox.TabStop = False
+        Me.DefenderGroupBox.BackColor = System.Drawing.Color.Transparent
+        Me.DefenderGroupBox.Controls.Add(Me.VulnerableRadioButton)
+        Me.DefenderGroupBox.Controls.Add(Me.ResistantRadioButton)
+        Me.DefenderGroupBox.Controls.Add(Me.DefenderLabel)
+        Me.DefenderGroupBox.Controls.Add(Me.ACTextBox)
+        Me.DefenderGroupBox.Controls.Add(Me.ACLabel)
+        Me.DefenderGroupBox.Font = New System.Drawing.Font("Book Antiqua", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DefenderGroupBox.Location = New System.Drawing.Point(16, 227)
+        Me.DefenderGroupBox.Margin = New System.Windows.Forms.Padding(2)
+        Me.DefenderGroupBox.Name = "DefenderGroupBox"
+        Me.DefenderGroupBox.Padding = New System.Windows.Forms.Padding(2)
+        Me.DefenderGroupBox.Size = New System.Drawing.Size(355, 115)
+        Me.DefenderGroupBox.TabIndex = 3
+        Me.DefenderGroupBox.TabStop = False
         '
         'VulnerableRadioButton
         '
@@ -328,34 +328,34 @@ Partial Class CombatCalculatorForm
         Me.AttackModTextBox.Text = "0"
         Me.AttackModTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'DmgGroupBox
+        'AttackerGroupBox
         '
-        Me.DmgGroupBox.BackColor = System.Drawing.Color.Transparent
-        Me.DmgGroupBox.Controls.Add(Me.CritBonusTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.CritBonusLabel)
-        Me.DmgGroupBox.Controls.Add(Me.AdvantageRadioButton)
-        Me.DmgGroupBox.Controls.Add(Me.DisadvantageRadioButton)
-        Me.DmgGroupBox.Controls.Add(Me.AttackerLabel)
-        Me.DmgGroupBox.Controls.Add(Me.DmgModTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.DmgDieNumTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.MinCritRollTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.MinCritRollLabel)
-        Me.DmgGroupBox.Controls.Add(Me.AttackNumTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.DmgDieComboBox)
-        Me.DmgGroupBox.Controls.Add(Me.DmgModLabel)
-        Me.DmgGroupBox.Controls.Add(Me.DmgDieNumLabel)
-        Me.DmgGroupBox.Controls.Add(Me.AttackNumLabel)
-        Me.DmgGroupBox.Controls.Add(Me.DmgDieLabel)
-        Me.DmgGroupBox.Controls.Add(Me.AttackModTextBox)
-        Me.DmgGroupBox.Controls.Add(Me.AttackModLabel)
-        Me.DmgGroupBox.Font = New System.Drawing.Font("Book Antiqua", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DmgGroupBox.Location = New System.Drawing.Point(16, 9)
-        Me.DmgGroupBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.DmgGroupBox.Name = "DmgGroupBox"
-        Me.DmgGroupBox.Padding = New System.Windows.Forms.Padding(2)
-        Me.DmgGroupBox.Size = New System.Drawing.Size(355, 206)
-        Me.DmgGroupBox.TabIndex = 1
-        Me.DmgGroupBox.TabStop = False
+        Me.AttackerGroupBox.BackColor = System.Drawing.Color.Transparent
+        Me.AttackerGroupBox.Controls.Add(Me.CritBonusTextBox)
+        Me.AttackerGroupBox.Controls.Add(Me.CritBonusLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.AdvantageRadioButton)
+        Me.AttackerGroupBox.Controls.Add(Me.DisadvantageRadioButton)
+        Me.AttackerGroupBox.Controls.Add(Me.AttackerLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.DmgModTextBox)
+        Me.AttackerGroupBox.Controls.Add(Me.DmgDieNumTextBox)
+        Me.AttackerGroupBox.Controls.Add(Me.MinCritRollTextBox)
+        Me.AttackerGroupBox.Controls.Add(Me.MinCritRollLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.AttackNumTextBox)
+        Me.AttackerGroupBox.Controls.Add(Me.DmgDieComboBox)
+        Me.AttackerGroupBox.Controls.Add(Me.DmgModLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.DmgDieNumLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.AttackNumLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.DmgDieLabel)
+        Me.AttackerGroupBox.Controls.Add(Me.AttackModTextBox)
+        Me.AttackerGroupBox.Controls.Add(Me.AttackModLabel)
+        Me.AttackerGroupBox.Font = New System.Drawing.Font("Book Antiqua", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AttackerGroupBox.Location = New System.Drawing.Point(16, 9)
+        Me.AttackerGroupBox.Margin = New System.Windows.Forms.Padding(2)
+        Me.AttackerGroupBox.Name = "AttackerGroupBox"
+        Me.AttackerGroupBox.Padding = New System.Windows.Forms.Padding(2)
+        Me.AttackerGroupBox.Size = New System.Drawing.Size(355, 206)
+        Me.AttackerGroupBox.TabIndex = 1
+        Me.AttackerGroupBox.TabStop = False
         '
         'CritBonusTextBox
         '
@@ -586,8 +586,8 @@ Partial Class CombatCalculatorForm
         Me.Controls.Add(Me.DefenseSummaryLabel)
         Me.Controls.Add(Me.AttackSummaryLabel)
         Me.Controls.Add(Me.VsLabel)
-        Me.Controls.Add(Me.ChanceToHitGroupBox)
-        Me.Controls.Add(Me.DmgGroupBox)
+        Me.Controls.Add(Me.DefenderGroupBox)
+        Me.Controls.Add(Me.AttackerGroupBox)
         Me.Controls.Add(Me.DmgCalcGroupBox)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(2)
@@ -596,10 +596,10 @@ Partial Class CombatCalculatorForm
         Me.MinimumSize = New System.Drawing.Size(675, 395)
         Me.Name = "CombatCalculatorForm"
         Me.Text = "Combat Calculator"
-        Me.ChanceToHitGroupBox.ResumeLayout(False)
-        Me.ChanceToHitGroupBox.PerformLayout()
-        Me.DmgGroupBox.ResumeLayout(False)
-        Me.DmgGroupBox.PerformLayout()
+        Me.DefenderGroupBox.ResumeLayout(False)
+        Me.DefenderGroupBox.PerformLayout()
+        Me.AttackerGroupBox.ResumeLayout(False)
+        Me.AttackerGroupBox.PerformLayout()
         Me.DmgCalcGroupBox.ResumeLayout(False)
         Me.ResumeLayout(False)
 
@@ -614,8 +614,8 @@ Partial Class CombatCalculatorForm
     Friend WithEvents MaxCritDmgLabel As Label
     Friend WithEvents MinCritRollLabel As Label
     Friend WithEvents MaxNormalDmgLabel As Label
-    Friend WithEvents ChanceToHitGroupBox As GroupBox
-    Friend WithEvents DmgGroupBox As GroupBox
+    Friend WithEvents DefenderGroupBox As GroupBox
+    Friend WithEvents AttackerGroupBox As GroupBox
     Friend WithEvents DmgCalcGroupBox As GroupBox
     Friend WithEvents DmgModLabel As Label
     Friend WithEvents DmgDieComboBox As ComboBox
